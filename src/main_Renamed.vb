@@ -25,11 +25,10 @@ Friend Class main_Renamed
 		Dim LocFld_Name2 As Object
 		Dim LocFld_Name3 As Object
 		If LocFld_Name2 = LocFld_Name3 Then
-			' Toggling Enabled on the focused box moves focus to the next control in tab order, so
-			' typing one digit advances to the next box.
+			' Focus moves from the focused box to the next control in tab order, so typing one digit
+			' advances to the next box.
 			LocFld_Name = Me.ActiveControl
-			LocFld_Name.Enabled = False
-			LocFld_Name.Enabled = True
+			Me.SelectNextControl(LocFld_Name, True, True, True, True)
 		End If
 	End Sub
 	
