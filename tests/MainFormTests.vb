@@ -1,14 +1,14 @@
-' Drives the real form main_Renamed as the program shows it, on a display (Xvfb under CI).
+' Drives the real form MainForm as the program shows it, on a display (Xvfb under CI).
 Public Class MainFormTests
-	Private Shared Function ShowForm() As main_Renamed
-		Dim form As New main_Renamed()
+	Private Shared Function ShowForm() As MainForm
+		Dim form As New MainForm()
 		form.Show()
 		Application.DoEvents()
 		Return form
 	End Function
 
 	' Types each character into whichever control the form has active, as a keyboard does.
-	Private Shared Sub TypeKeys(form As main_Renamed, keys As String)
+	Private Shared Sub TypeKeys(form As MainForm, keys As String)
 		For Each key As Char In keys
 			form.ActiveControl.Text = key
 			Application.DoEvents()
@@ -16,7 +16,7 @@ Public Class MainFormTests
 	End Sub
 
 	' Clicks Search and closes any box it opens; returns that box's title, or "" when none opened.
-	Private Shared Function ClickSearch(form As main_Renamed) As String
+	Private Shared Function ClickSearch(form As MainForm) As String
 		Dim boxTitle As String = ""
 		Using timer As New Timer With {.Interval = 200}
 			AddHandler timer.Tick, Sub()
@@ -34,11 +34,11 @@ Public Class MainFormTests
 		Return boxTitle
 	End Function
 
-	Private Shared Function Boxes(form As main_Renamed) As TextBox()
+	Private Shared Function Boxes(form As MainForm) As TextBox()
 		Return {form.n1, form.n2, form.n3, form.n4, form.n5, form.n6, form.n7, form.n8, form.n9, form.n10, form.n11, form.n120}
 	End Function
 
-	Private Shared Function Results(form As main_Renamed) As TextBox()
+	Private Shared Function Results(form As MainForm) As TextBox()
 		Return {form.FirstLicIssue, form.FirstLicIssueYear, form.ReIssue, form.CheckDigit, form.Text1, form.Text2, form.Text3, form.Text4, form.Text5}
 	End Function
 

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class main_Renamed
+Partial Class MainForm
 #Region "Windows フォーム デザイナで生成されたコード "
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
 		MyBase.New()
@@ -57,7 +57,7 @@ Partial Class main_Renamed
 	'コード エディタを使って変更しないでください。
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container
-		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(main_Renamed))
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
 		Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
 		Me.Command3 = New System.Windows.Forms.Button
 		Me.Command2 = New System.Windows.Forms.Button
@@ -653,7 +653,7 @@ Partial Class main_Renamed
 		Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
 		Me.Location = New System.Drawing.Point(4, 23)
 		Me.MaximizeBox = False
-		Me.Name = "main_Renamed"
+		Me.Name = "MainForm"
 		Me.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
 		Me.Text = "運転免許証　免許番号情報解析システム"

@@ -4,10 +4,10 @@ Option Explicit On
 ''' Form that splits a licence number into twelve one-digit boxes, n1 to n11 and n120, and decodes
 ''' it when Search is clicked.
 ''' </summary>
-Friend Class main_Renamed
+Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 	
-	Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		ActiveControl = n1
 	End Sub
 	
