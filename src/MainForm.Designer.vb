@@ -62,7 +62,7 @@ Partial Class MainForm
 		Me.Command3 = New System.Windows.Forms.Button
 		Me.Command2 = New System.Windows.Forms.Button
 		Me.Frame2 = New System.Windows.Forms.GroupBox
-		Me.n120 = New System.Windows.Forms.TextBox
+		Me.n12 = New System.Windows.Forms.TextBox
 		Me.n11 = New System.Windows.Forms.TextBox
 		Me.n10 = New System.Windows.Forms.TextBox
 		Me.n9 = New System.Windows.Forms.TextBox
@@ -129,7 +129,7 @@ Partial Class MainForm
 		Me.Command2.Text = "終了 (&E)"
 		Me.Command2.UseVisualStyleBackColor = False
 		Me.Frame2.BackColor = System.Drawing.SystemColors.Control
-		Me.Frame2.Controls.Add(Me.n120)
+		Me.Frame2.Controls.Add(Me.n12)
 		Me.Frame2.Controls.Add(Me.n11)
 		Me.Frame2.Controls.Add(Me.n10)
 		Me.Frame2.Controls.Add(Me.n9)
@@ -152,18 +152,18 @@ Partial Class MainForm
 		Me.Frame2.TabIndex = 20
 		Me.Frame2.TabStop = False
 		Me.Frame2.Text = "免許証番号"
-		Me.n120.AcceptsReturn = True
-		Me.n120.BackColor = System.Drawing.SystemColors.Window
-		Me.n120.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.n120.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.n120.ImeMode = System.Windows.Forms.ImeMode.Disable
-		Me.n120.Location = New System.Drawing.Point(299, 32)
-		Me.n120.MaxLength = 1
-		Me.n120.Name = "n120"
-		Me.n120.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.n120.Size = New System.Drawing.Size(17, 19)
-		Me.n120.TabIndex = 12
-		Me.n120.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.n12.AcceptsReturn = True
+		Me.n12.BackColor = System.Drawing.SystemColors.Window
+		Me.n12.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.n12.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.n12.ImeMode = System.Windows.Forms.ImeMode.Disable
+		Me.n12.Location = New System.Drawing.Point(299, 32)
+		Me.n12.MaxLength = 1
+		Me.n12.Name = "n12"
+		Me.n12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.n12.Size = New System.Drawing.Size(17, 19)
+		Me.n12.TabIndex = 12
+		Me.n12.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
 		Me.n11.AcceptsReturn = True
 		Me.n11.BackColor = System.Drawing.SystemColors.Window
 		Me.n11.Cursor = System.Windows.Forms.Cursors.IBeam
@@ -667,7 +667,7 @@ Partial Class MainForm
 
 	End Sub
 
-	Public WithEvents n120 As System.Windows.Forms.TextBox
+	Public WithEvents n12 As System.Windows.Forms.TextBox
 	Public WithEvents n11 As System.Windows.Forms.TextBox
 	Public WithEvents n10 As System.Windows.Forms.TextBox
 	Public WithEvents n9 As System.Windows.Forms.TextBox

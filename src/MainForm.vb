@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 ''' <summary>
-''' Form that splits a licence number into twelve one-digit boxes, n1 to n11 and n120, and decodes
+''' Form that splits a licence number into twelve one-digit boxes, n1 to n12, and decodes
 ''' it when Search is clicked.
 ''' </summary>
 Friend Class MainForm
@@ -13,7 +13,7 @@ Friend Class MainForm
 	
 	Sub Input_Num()
 		' Search is enabled only while all twelve boxes hold text.
-		If n1.Text <> "" And n2.Text <> "" And n3.Text <> "" And n4.Text <> "" And n5.Text <> "" And n6.Text <> "" And n7.Text <> "" And n8.Text <> "" And n9.Text <> "" And n10.Text <> "" And n11.Text <> "" And n120.Text <> "" Then
+		If n1.Text <> "" And n2.Text <> "" And n3.Text <> "" And n4.Text <> "" And n5.Text <> "" And n6.Text <> "" And n7.Text <> "" And n8.Text <> "" And n9.Text <> "" And n10.Text <> "" And n11.Text <> "" And n12.Text <> "" Then
 			Search.Enabled = True
 		Else
 			Search.Enabled = False
@@ -175,7 +175,7 @@ Friend Class MainForm
 			FirstLicIssueYear.Text = CStr(20) & S1
 		End If
 		' The twelfth digit is shown as the reissue count without change.
-		ReIssue.Text = n120.Text
+		ReIssue.Text = n12.Text
 		P1 = CDbl(n1.Text) * 5
 		P1 = CDbl(n2.Text) * 4 + P1
 		P1 = CDbl(n3.Text) * 3 + P1
@@ -240,7 +240,7 @@ Friend Class MainForm
 		n9.Text = ""
 		n10.Text = ""
 		n11.Text = ""
-		n120.Text = ""
+		n12.Text = ""
 		
 		Text1.Text = ""
 		Text2.Text = ""
@@ -344,10 +344,10 @@ Friend Class MainForm
 		End If
 	End Sub
 	
-	Private Sub n120_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n120.TextChanged
+	Private Sub n12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n12.TextChanged
 		Input_Num()
-		If IsNumeric(n120.Text) = False Then
-			n120.Text = ""
+		If IsNumeric(n12.Text) = False Then
+			n12.Text = ""
 		Else
 			Key_Move()
 		End If

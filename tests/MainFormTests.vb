@@ -35,7 +35,7 @@ Public Class MainFormTests
 	End Function
 
 	Private Shared Function Boxes(form As MainForm) As TextBox()
-		Return {form.n1, form.n2, form.n3, form.n4, form.n5, form.n6, form.n7, form.n8, form.n9, form.n10, form.n11, form.n120}
+		Return {form.n1, form.n2, form.n3, form.n4, form.n5, form.n6, form.n7, form.n8, form.n9, form.n10, form.n11, form.n12}
 	End Function
 
 	Private Shared Function Results(form As MainForm) As TextBox()
@@ -66,8 +66,8 @@ Public Class MainFormTests
 	Public Sub Typing_NonDigitIsClearedKeepsFocusAndDisablesSearch()
 		Using form = ShowForm()
 			TypeKeys(form, "12345678903x")
-			Assert.Equal("", form.n120.Text)
-			Assert.Same(form.n120, form.ActiveControl)
+			Assert.Equal("", form.n12.Text)
+			Assert.Same(form.n12, form.ActiveControl)
 			Assert.False(form.Search.Enabled)
 		End Using
 	End Sub
