@@ -21,15 +21,9 @@ Friend Class MainForm
 	End Sub
 	
 	Sub Key_Move()
-		Dim LocFld_Name As Object
-		Dim LocFld_Name2 As Object
-		Dim LocFld_Name3 As Object
-		If LocFld_Name2 = LocFld_Name3 Then
-			' Focus moves from the focused box to the next control in tab order, so typing one digit
-			' advances to the next box.
-			LocFld_Name = Me.ActiveControl
-			Me.SelectNextControl(LocFld_Name, True, True, True, True)
-		End If
+		' Focus moves from the focused box to the next control in tab order, so typing one digit
+		' advances to the next box.
+		Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 	End Sub
 	
 	Private Sub n1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles n1.TextChanged
