@@ -43,14 +43,14 @@ Friend Class MainForm
 	''' Text1 to Text5 show the check-digit steps.
 	''' </summary>
 	Private Sub Search_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Search.Click
-		Dim S1 As String
+		Dim YearDigits As String
 		
-		Dim P1 As Object
-		Dim P2 As Object
+		Dim WeightedSum As Object
+		Dim Quotient As Object
 		
-		Dim S3 As Object
-		Dim S4 As Object
-		Dim X1 As Short
+		Dim Multiple As Object
+		Dim Remainder As Object
+		Dim CheckValue As Short
 		' The first two digits form the code, so "0" and "0" give 0, which is the foreign-licence
 		' case. A leading zero with any other digit, such as 05, falls to Case Else.
 		Select Case CType(n1.Text & n2.Text, Short)
@@ -161,43 +161,43 @@ Friend Class MainForm
 			Case Else
 				FirstLicIssue.Text = "該当なし 不正なコード"
 		End Select
-		S1 = (n3.Text & n4.Text)
+		YearDigits = n3.Text & n4.Text
 		' Two-digit year pivot: 61 to 99 give 19xx, while 00 to 60 give 20xx, so 60 gives 2060.
-		If CDbl(S1) > 60 Then
-			FirstLicIssueYear.Text = CStr(19) & S1
+		If CDbl(YearDigits) > 60 Then
+			FirstLicIssueYear.Text = "19" & YearDigits
 		Else
-			FirstLicIssueYear.Text = CStr(20) & S1
+			FirstLicIssueYear.Text = "20" & YearDigits
 		End If
 		' The twelfth digit is shown as the reissue count without change.
 		ReIssue.Text = n12.Text
-		P1 = CDbl(n1.Text) * 5
-		P1 = CDbl(n2.Text) * 4 + P1
-		P1 = CDbl(n3.Text) * 3 + P1
-		P1 = CDbl(n4.Text) * 2 + P1
-		P1 = CDbl(n5.Text) * 7 + P1
-		P1 = CDbl(n6.Text) * 6 + P1
-		P1 = CDbl(n7.Text) * 5 + P1
-		P1 = CDbl(n8.Text) * 4 + P1
-		P1 = CDbl(n9.Text) * 3 + P1
-		P1 = CDbl(n10.Text) * 2 + P1
-		' Check digit: weights 5,4,3,2,7,6,5,4,3,2 over n1 to n10, then X1 = 11 - (P1 mod 11).
-		' Example 1234567890: P1 = 195, P2 = 17, S3 = 187, S4 = 8, X1 = 3.
-		P2 = P1 \ 11
-		S3 = P2 * 11
-		S4 = P1 - S3
-		X1 = 11 - S4
+		WeightedSum = CDbl(n1.Text) * 5
+		WeightedSum = CDbl(n2.Text) * 4 + WeightedSum
+		WeightedSum = CDbl(n3.Text) * 3 + WeightedSum
+		WeightedSum = CDbl(n4.Text) * 2 + WeightedSum
+		WeightedSum = CDbl(n5.Text) * 7 + WeightedSum
+		WeightedSum = CDbl(n6.Text) * 6 + WeightedSum
+		WeightedSum = CDbl(n7.Text) * 5 + WeightedSum
+		WeightedSum = CDbl(n8.Text) * 4 + WeightedSum
+		WeightedSum = CDbl(n9.Text) * 3 + WeightedSum
+		WeightedSum = CDbl(n10.Text) * 2 + WeightedSum
+		' Check digit: weights 5,4,3,2,7,6,5,4,3,2 over n1 to n10, then CheckValue = 11 - (WeightedSum mod 11).
+		' Example 1234567890: WeightedSum = 195, Quotient = 17, Multiple = 187, Remainder = 8, CheckValue = 3.
+		Quotient = WeightedSum \ 11
+		Multiple = Quotient * 11
+		Remainder = WeightedSum - Multiple
+		CheckValue = 11 - Remainder
 		
-		Text1.Text = CStr(P1)
-		Text2.Text = CStr(P2)
-		Text3.Text = CStr(S3)
-		Text4.Text = CStr(S4)
+		Text1.Text = CStr(WeightedSum)
+		Text2.Text = CStr(Quotient)
+		Text3.Text = CStr(Multiple)
+		Text4.Text = CStr(Remainder)
 		
-		Text5.Text = CStr(X1)
-		If X1 = CDbl(n11.Text) Then
+		Text5.Text = CStr(CheckValue)
+		If CheckValue = CDbl(n11.Text) Then
 			CheckDigit.Text = "True - 問題なし"
 		Else
-			' X1 runs from 1 to 11 and n11 holds one digit, so 10 is matched by 0 and 11 by 1.
-			Select Case X1
+			' CheckValue runs from 1 to 11 and n11 holds one digit, so 10 is matched by 0 and 11 by 1.
+			Select Case CheckValue
 				Case 10
 					If CDbl(n11.Text) = 0 Then
 						CheckDigit.Text = "True - 問題なし"
