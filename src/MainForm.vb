@@ -180,8 +180,9 @@ Friend Class MainForm
 		WeightedSum = CDbl(n8.Text) * 4 + WeightedSum
 		WeightedSum = CDbl(n9.Text) * 3 + WeightedSum
 		WeightedSum = CDbl(n10.Text) * 2 + WeightedSum
-		' Check digit: weights 5,4,3,2,7,6,5,4,3,2 over n1 to n10, then CheckValue = 11 - (WeightedSum mod 11).
-		' Example 1234567890: WeightedSum = 195, Quotient = 17, Multiple = 187, Remainder = 8, CheckValue = 3.
+		' Check digit: weights 5,4,3,2,7,6,5,4,3,2 over n1 to n10, then
+		' CheckValue = 11 - (WeightedSum mod 11). Example 1234567890: WeightedSum = 195,
+		' Quotient = 17, Multiple = 187, Remainder = 8, CheckValue = 3.
 		Quotient = WeightedSum \ 11
 		Multiple = Quotient * 11
 		Remainder = WeightedSum - Multiple
